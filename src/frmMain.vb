@@ -358,8 +358,8 @@ Public Class frmMain
     End Sub
 
     Private Sub txtReceive_TextChanged(sender As Object, e As EventArgs) Handles txtReceive.TextChanged
-        ' Matches only when the box holds exactly this text and nothing else.
-        If txtReceive.Text = "收到订单" Then
+        ' Matches when the newest reply is exactly this text: ShowMsg ends the box with it and two line breaks.
+        If (vbCrLf & txtReceive.Text).EndsWith(vbCrLf & "收到订单" & vbCrLf & vbCrLf) Then
             MessageBox.Show("订单已受理")
         End If
     End Sub

@@ -221,8 +221,15 @@ Public Class FrmMainTests
                         Assert.Equal(expected, Encoding.Unicode.GetString(received))
                         Assert.EndsWith("传送了 " & bytes.Length & " 个元组位的资料 !!" & vbCrLf, status.Text)
                     Next
-                    order.Send(Encoding.Unicode.GetBytes("收到订单"))
-                    WaitFor(Function() Find(Of TextBox)(form, "txtReceive").Text.StartsWith("收到订单" & vbCrLf))
+                    ' Each reply is awaited before the next, so that TCP does not merge two into one read.
+                    Dim replies = Find(Of TextBox)(form, "txtReceive")
+                    Dim shown = ""
+                    For Each reply In {("收到订单", 1), ("未收到订单", 1), ("收到订单", 2)}
+                        order.Send(Encoding.Unicode.GetBytes(reply.Item1))
+                        shown &= reply.Item1 & vbCrLf
+                        WaitFor(Function() replies.Text = shown & vbCrLf)
+                        Assert.Equal(reply.Item2, dialogs.Where(Function(d) d.Contains("订单已受理")).Count())
+                    Next
                 Finally
                     form.CloseConnection()
                     order.Close()
@@ -253,19 +260,6 @@ Public Class FrmMainTests
                 Assert.Contains(dialogs, Function(d) d.Contains(refusal))
                 Assert.Equal("", Find(Of TextBox)(form, "txtMessage").Text)
                 Assert.False(form.IsDisposed)
-            End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub OnlyTheExactAcknowledgementIsAnnounced()
-        WithForm(
-            Sub(form, dialogs)
-                Dim replies = Find(Of TextBox)(form, "txtReceive")
-                replies.Text = "收到订单" & vbCrLf
-                Application.DoEvents()
-                Assert.Empty(dialogs)
-                replies.Text = "收到订单"
-                Assert.Contains(dialogs, Function(d) d.Contains("订单已受理"))
             End Sub)
     End Sub
 End Class
