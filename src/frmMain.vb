@@ -245,18 +245,20 @@ Public Class frmMain
     Private Sub AcceptProcedure() '副執行緒進入點
         Dim MsgLen As Long
         Dim MsgByte(1024) As Byte
+        Dim MsgChar(1024) As Char
+        Dim MsgDecoder As Decoder = Encoding.Unicode.GetDecoder()
         Dim Message As String
         Try
             Do
                 ' Receive blocks until the server sends data, so this loop runs on the worker
                 ' thread to keep the window responsive.
                 MsgLen = mySocket.Receive(MsgByte) '接收訊息
-                ' Receive fills only the first MsgLen bytes, but GetString decodes the whole
-                ' 1025-byte array. The Substring keeps MsgLen \ 2 characters because UTF-16 uses
-                ' two bytes per character. For example, 10 bytes received gives 5 characters; with
-                ' 11 bytes the odd trailing byte is dropped.
-                Message = Encoding.Unicode.GetString(MsgByte)
-                Message = Message.Substring(0, CInt(MsgLen \ 2))
+                ' Zero bytes means the server has closed the connection, so the thread ends.
+                If MsgLen = 0 Then Exit Do
+                ' Only the first MsgLen bytes are decoded. UTF-16 uses two bytes per character, so
+                ' 10 bytes received gives 5 characters; with 11 bytes the decoder keeps the odd
+                ' trailing byte and puts it in front of the next read.
+                Message = New String(MsgChar, 0, MsgDecoder.GetChars(MsgByte, 0, CInt(MsgLen), MsgChar, 0))
                 MsgBuf &= Message & vbCrLf
                 ' MsgBuf is appended on the worker thread, and ShowMsg hands the display update to
                 ' the UI thread.
@@ -269,17 +271,22 @@ Public Class frmMain
     End Sub
 
     Private Sub btnConnect_Click(sender As Object, e As EventArgs) Handles btnConnect.Click '創建socket與主機連結
-        ' The port text is converted before the Try, so non-numeric text throws outside the
-        ' SocketException handler.
-        intPort = txtPort.Text
         Try
+            intPort = txtPort.Text
+            ' A new connection replaces the one before, which is closed along with its thread.
+            If mySocket IsNot Nothing Then CloseConnection()
             mySocket = New System.Net.Sockets.Socket(Net.Sockets.AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
-            ' Only SocketException is caught; a malformed address makes IPAddress.Parse throw
-            ' FormatException. Connect blocks the UI thread until it succeeds or fails.
+            ' Connect blocks the UI thread until it succeeds or fails.
             mySocket.Connect(New Net.IPEndPoint(Net.IPAddress.Parse(txtAddress.Text), intPort))
             txtMessage.Text = "连线至远端 Socket ........." & vbCrLf
+            ' A thread runs only once, so each connection gets a receiver thread of its own.
+            AcceptThread = New Thread(AddressOf AcceptProcedure) With {.IsBackground = True}
             AcceptThread.Start()
         Catch ex As SocketException
+            MessageBox.Show(ex.Message)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException OrElse
+                                   TypeOf ex Is ArgumentOutOfRangeException OrElse TypeOf ex Is FormatException
+            ' The port is not a number from 0 to 65535, or the address is not an IPv4 address in digits.
             MessageBox.Show(ex.Message)
         End Try
     End Sub
@@ -301,9 +308,10 @@ Public Class frmMain
         lbSend.Text = "单号：" + num.ToString + vbCrLf + "称呼：" + nameBox.Text + vbCrLf + "位置：" + locaBox.Text + vbCrLf + "电话：" + pnumBox.Text + vbCrLf + "餐品：" + vbCrLf + cartNames.Text
 
         Try
-            ' mySocket stays Nothing until btnConnect succeeds. The text is sent as UTF-16,
-            ' matching the decoding in AcceptProcedure, so the reported count is bytes; 100
-            ' characters sends 200 bytes.
+            ' mySocket stays Nothing until a connection is first tried; sending then fails as on
+            ' a socket that is not connected. The text is sent as UTF-16, matching the decoding in
+            ' AcceptProcedure, so the reported count is bytes; 100 characters sends 200 bytes.
+            If mySocket Is Nothing Then Throw New SocketException(SocketError.NotConnected)
             ByteSendBuf = mySocket.Send(Encoding.Unicode.GetBytes(lbSend.Text))
             txtMessage.Text &= "传送了 " & ByteSendBuf.ToString & " 个元组位的资料 !!" & vbCrLf
         Catch ex As SocketException

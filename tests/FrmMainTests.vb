@@ -201,35 +201,57 @@ Public Class FrmMainTests
                 Find(Of TextBox)(form, "pnumBox").Text = "13900000000"
                 Click(form, "btnMilk")
                 Click(form, "btnDonut")
-                Click(form, "btnConnect")
-                Dim order = kitchen.AcceptSocket()
-                order.ReceiveTimeout = 5000
+                Dim order As Socket = Nothing
+                Dim connect = Sub()
+                                  Click(form, "btnConnect")
+                                  order = kitchen.AcceptSocket()
+                                  order.ReceiveTimeout = 5000
+                              End Sub
+                Dim status = Find(Of TextBox)(form, "txtMessage")
+                Dim sendOrder = Sub(number As Integer)
+                                    Click(form, "btnSend")
+                                    Dim expected = "单号：" & number & vbCrLf & "称呼：李女士" & vbCrLf & "位置：3车厢8号位" & vbCrLf &
+                                                   "电话：13900000000" & vbCrLf & "餐品：" & vbCrLf & "milk" & vbCrLf & "Donut" & vbCrLf
+                                    Assert.Equal(expected, Find(Of TextBox)(form, "lbSend").Text)
+                                    Dim bytes = Encoding.Unicode.GetBytes(expected)
+                                    Dim received(bytes.Length - 1) As Byte
+                                    Dim count = 0
+                                    Do While count < bytes.Length
+                                        count += order.Receive(received, count, bytes.Length - count, SocketFlags.None)
+                                    Loop
+                                    Assert.Equal(expected, Encoding.Unicode.GetString(received))
+                                    Assert.EndsWith("传送了 " & bytes.Length & " 个元组位的资料 !!" & vbCrLf, status.Text)
+                                End Sub
+                ' Each reply is awaited before the next, so that TCP does not merge two into one read.
+                Dim replies = Find(Of TextBox)(form, "txtReceive")
+                Dim shown = ""
+                Dim reply = Sub(text As String, announced As Integer)
+                                order.Send(Encoding.Unicode.GetBytes(text))
+                                shown &= text & vbCrLf
+                                WaitFor(Function() replies.Text = shown & vbCrLf)
+                                Assert.Equal(announced, dialogs.Where(Function(d) d.Contains("订单已受理")).Count())
+                            End Sub
+                connect()
                 Try
-                    Dim status = Find(Of TextBox)(form, "txtMessage")
                     Assert.Equal("连线至远端 Socket ........." & vbCrLf, status.Text)
-                    For Each number In {1, 2}
-                        Click(form, "btnSend")
-                        Dim expected = "单号：" & number & vbCrLf & "称呼：李女士" & vbCrLf & "位置：3车厢8号位" & vbCrLf &
-                                       "电话：13900000000" & vbCrLf & "餐品：" & vbCrLf & "milk" & vbCrLf & "Donut" & vbCrLf
-                        Assert.Equal(expected, Find(Of TextBox)(form, "lbSend").Text)
-                        Dim bytes = Encoding.Unicode.GetBytes(expected)
-                        Dim received(bytes.Length - 1) As Byte
-                        Dim count = 0
-                        Do While count < bytes.Length
-                            count += order.Receive(received, count, bytes.Length - count, SocketFlags.None)
-                        Loop
-                        Assert.Equal(expected, Encoding.Unicode.GetString(received))
-                        Assert.EndsWith("传送了 " & bytes.Length & " 个元组位的资料 !!" & vbCrLf, status.Text)
-                    Next
-                    ' Each reply is awaited before the next, so that TCP does not merge two into one read.
-                    Dim replies = Find(Of TextBox)(form, "txtReceive")
-                    Dim shown = ""
-                    For Each reply In {("收到订单", 1), ("未收到订单", 1), ("收到订单", 2)}
-                        order.Send(Encoding.Unicode.GetBytes(reply.Item1))
-                        shown &= reply.Item1 & vbCrLf
-                        WaitFor(Function() replies.Text = shown & vbCrLf)
-                        Assert.Equal(reply.Item2, dialogs.Where(Function(d) d.Contains("订单已受理")).Count())
-                    Next
+                    sendOrder(1)
+                    sendOrder(2)
+                    reply("收到订单", 1)
+                    reply("未收到订单", 1)
+                    ' Connecting again closes the connection before and goes on over the new one.
+                    Dim before = order
+                    connect()
+                    Assert.Equal(0, before.Receive(New Byte(0) {}))
+                    before.Close()
+                    sendOrder(3)
+                    reply("收到订单", 2)
+                    ' When the kitchen closes the connection, the box keeps what it showed.
+                    order.Close()
+                    Dim until As Date = Date.Now.AddMilliseconds(500)
+                    Do While Date.Now < until
+                        Application.DoEvents()
+                    Loop
+                    Assert.Equal(shown & vbCrLf, replies.Text)
                 Finally
                     form.CloseConnection()
                     order.Close()
@@ -239,7 +261,7 @@ Public Class FrmMainTests
     End Sub
 
     <Fact>
-    Public Sub RefusedConnectionShowsTheSocketErrorAndCarriesOn()
+    Public Sub ConnectionAndSendErrorsShowTheirMessageAndCarryOn()
         Dim closed As New TcpListener(IPAddress.Loopback, 0)
         closed.Start()
         Dim port = CType(closed.LocalEndpoint, IPEndPoint).Port
@@ -254,10 +276,24 @@ Public Class FrmMainTests
         End Try
         WithForm(
             Sub(form, dialogs)
-                Find(Of TextBox)(form, "txtAddress").Text = "127.0.0.1"
-                Find(Of TextBox)(form, "txtPort").Text = port.ToString()
+                Click(form, "btnSend")
+                Assert.Contains(New SocketException(SocketError.NotConnected).Message, dialogs.Single())
+                Dim address = Find(Of TextBox)(form, "txtAddress")
+                Dim portBox = Find(Of TextBox)(form, "txtPort")
+                ' A port that is not a number, one too long for a number and one above 65535, then
+                ' an address that is a host name: each shows one message and connects nowhere.
+                address.Text = "127.0.0.1"
+                For Each mistyped In {"abc", "99999999999", "70000"}
+                    portBox.Text = mistyped
+                    Click(form, "btnConnect")
+                Next
+                portBox.Text = port.ToString()
+                address.Text = "localhost"
                 Click(form, "btnConnect")
-                Assert.Contains(dialogs, Function(d) d.Contains(refusal))
+                Assert.Equal(5, dialogs.Count)
+                address.Text = "127.0.0.1"
+                Click(form, "btnConnect")
+                Assert.Contains(refusal, dialogs.Last())
                 Assert.Equal("", Find(Of TextBox)(form, "txtMessage").Text)
                 Assert.False(form.IsDisposed)
             End Sub)
