@@ -15,7 +15,7 @@ Public Class frmMain
     Private mousey As Integer
     Public cart As String
     '-----------------------------------
-    Dim AcceptThread As New Thread(AddressOf AcceptProcedure) With {.IsBackground = True} '宣告副執行緒物件
+    Dim AcceptThread As New Thread(AddressOf AcceptProcedure) '宣告副執行緒物件
     Private intPort As Integer
     Private mySocket As Socket
     Private MsgBuf As String '收到的訊息
@@ -263,7 +263,6 @@ Public Class frmMain
                 ' MsgBuf is appended on the worker thread, and ShowMsg hands the display update to
                 ' the UI thread.
                 ShowMsg()
-                Array.Clear(MsgByte, 0, MsgByte.Length)
             Loop
         Catch ex As System.Net.Sockets.SocketException
             MessageBox.Show(ex.Message)
