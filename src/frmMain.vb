@@ -85,7 +85,7 @@ Public Class frmMain
         pnlInfo.Visible = False
     End Sub
 
-    Private Sub Button1_Click_1(sender As Object, e As EventArgs) Handles btnLink.Click
+    Private Sub btnLink_Click(sender As Object, e As EventArgs) Handles btnLink.Click
         pnlHeight.Height = btnLink.Height
         pnlHeight.Top = btnLink.Top
         pnlFoods.Visible = False
@@ -121,7 +121,7 @@ Public Class frmMain
         End If
     End Sub
 
-    Private Sub minimize_Click_1(sender As Object, e As EventArgs) Handles minimize.Click
+    Private Sub minimize_Click(sender As Object, e As EventArgs) Handles minimize.Click
         Me.WindowState = FormWindowState.Minimized
     End Sub
 
@@ -144,34 +144,34 @@ Public Class frmMain
         drag = False
     End Sub
 
-    Private Sub btnFood1_Click(sender As Object, e As EventArgs) Handles btnHamburger.Click
+    Private Sub btnHamburger_Click(sender As Object, e As EventArgs) Handles btnHamburger.Click
         ' The cart is plain text with one line per item. The label text is what gets sent, and
         ' adding the same item again adds another line.
         cartNames.Text &= labHamburger.Text & vbCrLf
         MsgBox("一个" & labHamburger.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnHotdog.Click
+    Private Sub btnHotdog_Click(sender As Object, e As EventArgs) Handles btnHotdog.Click
         cartNames.Text &= labHotdog.Text & vbCrLf
         MsgBox("一个" & labHotdog.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnFriedchicken.Click
+    Private Sub btnFriedchicken_Click(sender As Object, e As EventArgs) Handles btnFriedchicken.Click
         cartNames.Text &= labFriedchicken.Text & vbCrLf
         MsgBox("一个" & labFriedchicken.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
 
-    Private Sub Button5_Click(sender As Object, e As EventArgs) Handles btnFrenchfries.Click
+    Private Sub btnFrenchfries_Click(sender As Object, e As EventArgs) Handles btnFrenchfries.Click
         cartNames.Text &= labFrenchfries.Text & vbCrLf
         MsgBox("一个" & labFrenchfries.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles btnSetmeal.Click
+    Private Sub btnSetmeal_Click(sender As Object, e As EventArgs) Handles btnSetmeal.Click
         cartNames.Text &= labSetmeal.Text & vbCrLf
         MsgBox("一个" & labSetmeal.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
 
-    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles btnCoco.Click
+    Private Sub btnCoco_Click(sender As Object, e As EventArgs) Handles btnCoco.Click
         cartNames.Text &= labCoco.Text & vbCrLf
         MsgBox("一个" & labCoco.Text & "已加入购物车！", MsgBoxStyle.OkOnly, "添加成功")
     End Sub
