@@ -33,7 +33,7 @@ Partial Class frmMain
         Me.Label19 = New System.Windows.Forms.Label()
         Me.btnAboutUs = New System.Windows.Forms.Button()
         Me.btnMyCart = New System.Windows.Forms.Button()
-        Me.btnPudding = New System.Windows.Forms.Button()
+        Me.btnDesserts = New System.Windows.Forms.Button()
         Me.btnDrinks = New System.Windows.Forms.Button()
         Me.btnFoods = New System.Windows.Forms.Button()
         Me.pnlHeight = New System.Windows.Forms.Panel()
@@ -177,7 +177,7 @@ Partial Class frmMain
         Me.pnlLeftSide.Controls.Add(Me.Label19)
         Me.pnlLeftSide.Controls.Add(Me.btnAboutUs)
         Me.pnlLeftSide.Controls.Add(Me.btnMyCart)
-        Me.pnlLeftSide.Controls.Add(Me.btnPudding)
+        Me.pnlLeftSide.Controls.Add(Me.btnDesserts)
         Me.pnlLeftSide.Controls.Add(Me.btnDrinks)
         Me.pnlLeftSide.Controls.Add(Me.btnFoods)
         Me.pnlLeftSide.Dock = System.Windows.Forms.DockStyle.Left
@@ -304,22 +304,22 @@ Partial Class frmMain
         Me.btnMyCart.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
         Me.btnMyCart.UseVisualStyleBackColor = False
         '
-        'btnPudding
+        'btnDesserts
         '
-        Me.btnPudding.BackColor = System.Drawing.Color.FromArgb(CType(CType(175, Byte), Integer), CType(CType(17, Byte), Integer), CType(CType(23, Byte), Integer))
-        Me.btnPudding.BackgroundImage = My.Resources.Resources.icon_desert
-        Me.btnPudding.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.btnPudding.FlatAppearance.BorderSize = 0
-        Me.btnPudding.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.btnPudding.Font = New System.Drawing.Font("微软雅黑", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
-        Me.btnPudding.ForeColor = System.Drawing.SystemColors.Control
-        Me.btnPudding.Location = New System.Drawing.Point(0, 460)
-        Me.btnPudding.Margin = New System.Windows.Forms.Padding(4)
-        Me.btnPudding.Name = "btnPudding"
-        Me.btnPudding.Size = New System.Drawing.Size(300, 56)
-        Me.btnPudding.TabIndex = 5
-        Me.btnPudding.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
-        Me.btnPudding.UseVisualStyleBackColor = False
+        Me.btnDesserts.BackColor = System.Drawing.Color.FromArgb(CType(CType(175, Byte), Integer), CType(CType(17, Byte), Integer), CType(CType(23, Byte), Integer))
+        Me.btnDesserts.BackgroundImage = My.Resources.Resources.icon_desert
+        Me.btnDesserts.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.btnDesserts.FlatAppearance.BorderSize = 0
+        Me.btnDesserts.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnDesserts.Font = New System.Drawing.Font("微软雅黑", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(134, Byte))
+        Me.btnDesserts.ForeColor = System.Drawing.SystemColors.Control
+        Me.btnDesserts.Location = New System.Drawing.Point(0, 460)
+        Me.btnDesserts.Margin = New System.Windows.Forms.Padding(4)
+        Me.btnDesserts.Name = "btnDesserts"
+        Me.btnDesserts.Size = New System.Drawing.Size(300, 56)
+        Me.btnDesserts.TabIndex = 5
+        Me.btnDesserts.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageBeforeText
+        Me.btnDesserts.UseVisualStyleBackColor = False
         '
         'btnDrinks
         '
@@ -1558,7 +1558,7 @@ Partial Class frmMain
     Friend WithEvents pnlHeight As Panel
     Friend WithEvents btnAboutUs As Button
     Friend WithEvents btnMyCart As Button
-    Friend WithEvents btnPudding As Button
+    Friend WithEvents btnDesserts As Button
     Friend WithEvents btnDrinks As Button
     Friend WithEvents pnlTopSide As Panel
     Friend WithEvents pnlFoods As Panel

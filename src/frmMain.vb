@@ -49,9 +49,9 @@ Public Class frmMain
         pnlInfo.Visible = False
     End Sub
 
-    Private Sub btnPudding_Click(sender As Object, e As EventArgs) Handles btnPudding.Click
-        pnlHeight.Height = btnPudding.Height
-        pnlHeight.Top = btnPudding.Top
+    Private Sub btnDesserts_Click(sender As Object, e As EventArgs) Handles btnDesserts.Click
+        pnlHeight.Height = btnDesserts.Height
+        pnlHeight.Top = btnDesserts.Top
         pnlFoods.Visible = False
         pnlDrinks.Visible = False
         pnlDeserts.Visible = True

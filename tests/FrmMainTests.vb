@@ -105,7 +105,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub EachSideButtonShowsOnlyItsPanel()
-        Dim screens = {({"btnFoods", "pnlFoods"}), ({"btnDrinks", "pnlDrinks"}), ({"btnPudding", "pnlDeserts"}),
+        Dim screens = {({"btnFoods", "pnlFoods"}), ({"btnDrinks", "pnlDrinks"}), ({"btnDesserts", "pnlDeserts"}),
                        ({"btnMyCart", "pnlMyCart"}), ({"btnAboutUs", "pnlAboutUs"}), ({"btnLink", "pnlPort"}), ({"btnInfo", "pnlInfo"})}
         WithForm(
             Sub(form, dialogs)
