@@ -258,7 +258,7 @@ Public Class frmMain
                 ' Only the first MsgLen bytes are decoded. UTF-16 uses two bytes per character, so
                 ' 10 bytes received gives 5 characters; with 11 bytes the decoder keeps the odd
                 ' trailing byte and puts it in front of the next read.
-                Message = New String(MsgChar, 0, MsgDecoder.GetChars(MsgByte, 0, CInt(MsgLen), MsgChar, 0))
+                Message = New String(MsgChar, 0, MsgDecoder.GetChars(MsgByte, 0, MsgLen, MsgChar, 0))
                 MsgBuf &= Message & vbCrLf
                 ' MsgBuf is appended on the worker thread, and ShowMsg hands the display update to
                 ' the UI thread.
@@ -301,8 +301,7 @@ Public Class frmMain
     End Sub
 
     Private Sub sendCartNames_Click(sender As Object, e As EventArgs) Handles btnSend.Click
-        Dim SendBuf(1024) As Byte
-        Dim ByteSendBuf As Long
+        Dim SentLen As Long
         ' The order is plain text with one labelled field per line, followed by the cart lines.
         lbSend.Text = "单号：" + num.ToString + vbCrLf + "称呼：" + nameBox.Text + vbCrLf + "位置：" + locaBox.Text + vbCrLf + "电话：" + pnumBox.Text + vbCrLf + "餐品：" + vbCrLf + cartNames.Text
 
@@ -311,8 +310,8 @@ Public Class frmMain
             ' a socket that is not connected. The text is sent as UTF-16, matching the decoding in
             ' AcceptProcedure, so the reported count is bytes; 100 characters sends 200 bytes.
             If mySocket Is Nothing Then Throw New SocketException(SocketError.NotConnected)
-            ByteSendBuf = mySocket.Send(Encoding.Unicode.GetBytes(lbSend.Text))
-            txtMessage.Text &= "传送了 " & ByteSendBuf.ToString & " 个元组位的资料 !!" & vbCrLf
+            SentLen = mySocket.Send(Encoding.Unicode.GetBytes(lbSend.Text))
+            txtMessage.Text &= "传送了 " & SentLen.ToString & " 个元组位的资料 !!" & vbCrLf
         Catch ex As SocketException
             MessageBox.Show(ex.Message)
         End Try
@@ -344,9 +343,7 @@ Public Class frmMain
     Public Sub ShowMsg()
         '--副工作階執行緒控制主工作階執行緒txtReceive,以跨執行緒到主工作的控制項
         If txtReceive.InvokeRequired Then
-            Dim cbf As CallbackFunc
-            cbf = New CallbackFunc(AddressOf ShowMsg) '利用AddressOf取函式位址
-            Me.Invoke(cbf)
+            Me.Invoke(New CallbackFunc(AddressOf ShowMsg)) '利用AddressOf取函式位址
         Else
             txtReceive.Text = MsgBuf & vbCrLf
         End If
